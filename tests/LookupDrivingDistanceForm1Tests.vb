@@ -1,8 +1,11 @@
 Public Class LookupDrivingDistanceForm1Tests
 
-    Private Shared Function ShownForm() As LookupDrivingDistanceForm1
+    ' Shows the form with the given cities picked in its two lists.
+    Private Shared Function ShownForm(Optional departure As String = Nothing, Optional destination As String = Nothing) As LookupDrivingDistanceForm1
         Dim form As New LookupDrivingDistanceForm1()
         form.Show()
+        form.DepartureComboBox.SelectedItem = departure
+        form.DestinationComboBox.SelectedItem = destination
         Return form
     End Function
 
@@ -47,24 +50,14 @@ Public Class LookupDrivingDistanceForm1Tests
         Assert.True(main.IsDisposed)
     End Sub
 
-    <Fact>
-    Public Sub CalculateShowsMilesAndDrivingTime()
-        Using form = ShownForm()
-            form.DepartureComboBox.SelectedItem = "Boston"
-            form.DestinationComboBox.SelectedItem = "Chicago"
+    ' Boston to Dallas, 1753 miles, takes 40.77 hours: 40 whole hours, not 41, and 46 minutes.
+    <Theory>
+    <InlineData("Boston", "Chicago", "1004", "23", "21")>
+    <InlineData("Boston", "Dallas", "1753", "40", "46")>
+    Public Sub CalculateShowsMilesAndDrivingTime(departure As String, destination As String, miles As String, hours As String, minutes As String)
+        Using form = ShownForm(departure, destination)
             form.CalculateButton.PerformClick()
-            Assert.Equal({"1004", "23", "21"}, Results(form))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CalculateCountsWholeHoursAndRoundsTheMinutes()
-        ' 1753 miles take 40.77 hours: 40 whole hours, not 41, and 46 minutes.
-        Using form = ShownForm()
-            form.DepartureComboBox.SelectedItem = "Boston"
-            form.DestinationComboBox.SelectedItem = "Dallas"
-            form.CalculateButton.PerformClick()
-            Assert.Equal({"1753", "40", "46"}, Results(form))
+            Assert.Equal({miles, hours, minutes}, Results(form))
         End Using
     End Sub
 
@@ -72,8 +65,7 @@ Public Class LookupDrivingDistanceForm1Tests
     <InlineData(Nothing, "Please select your departure location from the drop-down box")>
     <InlineData("Boston", "Please select your destination location from the drop-down box")>
     Public Sub CalculateAsksForTheMissingCity(departure As String, expected As String)
-        Using form = ShownForm()
-            form.DepartureComboBox.SelectedItem = departure
+        Using form = ShownForm(departure)
             Assert.Contains(expected, CalculateAnsweringMessage(form))
             Assert.Equal({"", "", ""}, Results(form))
         End Using
@@ -81,9 +73,7 @@ Public Class LookupDrivingDistanceForm1Tests
 
     <Fact>
     Public Sub ClearEmptiesChoicesAndResults()
-        Using form = ShownForm()
-            form.DepartureComboBox.SelectedItem = "Boston"
-            form.DestinationComboBox.SelectedItem = "Chicago"
+        Using form = ShownForm("Boston", "Chicago")
             form.CalculateButton.PerformClick()
             form.ClearButton.PerformClick()
             Assert.Equal({-1, -1}, {form.DepartureComboBox.SelectedIndex, form.DestinationComboBox.SelectedIndex})
