@@ -37,8 +37,8 @@ Partial Class LookupDrivingDistanceForm1
         Me.DrivingLabel = New System.Windows.Forms.Label()
         Me.HoursLabel = New System.Windows.Forms.Label()
         Me.MinutesLabel = New System.Windows.Forms.Label()
-        Me.WhateverLabel = New System.Windows.Forms.Label()
-        Me.SomethingLabel = New System.Windows.Forms.Label()
+        Me.HrsLabel = New System.Windows.Forms.Label()
+        Me.MinLabel = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'Label3
@@ -175,31 +175,31 @@ Partial Class LookupDrivingDistanceForm1
         Me.MinutesLabel.Size = New System.Drawing.Size(42, 23)
         Me.MinutesLabel.TabIndex = 33
         '
-        'WhateverLabel
+        'HrsLabel
         '
-        Me.WhateverLabel.AutoSize = True
-        Me.WhateverLabel.Location = New System.Drawing.Point(385, 291)
-        Me.WhateverLabel.Name = "WhateverLabel"
-        Me.WhateverLabel.Size = New System.Drawing.Size(21, 13)
-        Me.WhateverLabel.TabIndex = 34
-        Me.WhateverLabel.Text = "hrs"
+        Me.HrsLabel.AutoSize = True
+        Me.HrsLabel.Location = New System.Drawing.Point(385, 291)
+        Me.HrsLabel.Name = "HrsLabel"
+        Me.HrsLabel.Size = New System.Drawing.Size(21, 13)
+        Me.HrsLabel.TabIndex = 34
+        Me.HrsLabel.Text = "hrs"
         '
-        'SomethingLabel
+        'MinLabel
         '
-        Me.SomethingLabel.AutoSize = True
-        Me.SomethingLabel.Location = New System.Drawing.Point(498, 291)
-        Me.SomethingLabel.Name = "SomethingLabel"
-        Me.SomethingLabel.Size = New System.Drawing.Size(23, 13)
-        Me.SomethingLabel.TabIndex = 35
-        Me.SomethingLabel.Text = "min"
+        Me.MinLabel.AutoSize = True
+        Me.MinLabel.Location = New System.Drawing.Point(498, 291)
+        Me.MinLabel.Name = "MinLabel"
+        Me.MinLabel.Size = New System.Drawing.Size(23, 13)
+        Me.MinLabel.TabIndex = 35
+        Me.MinLabel.Text = "min"
         '
         'LookupDrivingDistanceForm1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(624, 442)
-        Me.Controls.Add(Me.SomethingLabel)
-        Me.Controls.Add(Me.WhateverLabel)
+        Me.Controls.Add(Me.MinLabel)
+        Me.Controls.Add(Me.HrsLabel)
         Me.Controls.Add(Me.MinutesLabel)
         Me.Controls.Add(Me.HoursLabel)
         Me.Controls.Add(Me.DrivingLabel)
@@ -236,7 +236,7 @@ Partial Class LookupDrivingDistanceForm1
     Friend WithEvents DrivingLabel As System.Windows.Forms.Label
     Friend WithEvents HoursLabel As System.Windows.Forms.Label
     Friend WithEvents MinutesLabel As System.Windows.Forms.Label
-    Friend WithEvents WhateverLabel As System.Windows.Forms.Label
-    Friend WithEvents SomethingLabel As System.Windows.Forms.Label
+    Friend WithEvents HrsLabel As System.Windows.Forms.Label
+    Friend WithEvents MinLabel As System.Windows.Forms.Label
 
 End Class
